@@ -114,9 +114,10 @@ Namespace ASP
 
         ''' <summary>
         ''' Invokes the static helper with a Nothing target, and the parameter array is passed
-        ''' through as its argument list. It does nothing when the lookup failed.
+        ''' through as its argument list. It does nothing when the lookup failed. Builders pass either
+        ''' the five-slot array or its five values, which ParamArray packs into the same array.
         ''' </summary>
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
@@ -856,6 +857,281 @@ Namespace ASP
             __ctrl.Add(serviceItem)
             Dim extensionItem As System.Web.UI.WebControls.ListItem = __BuildControl__control34()
             __ctrl.Add(extensionItem)
+        End Sub
+
+        ''' <summary>
+        ''' Creates the platform filter, stores it in Platform, and fills it with the six items
+        ''' above.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlPlatform() As System.Web.UI.WebControls.RadioButtonList
+            Dim list As System.Web.UI.WebControls.RadioButtonList = New System.Web.UI.WebControls.RadioButtonList()
+            Platform = list
+            list.ApplyStyleSheetSkin(Me)
+            list.ID = "Platform"
+            list.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+            list.RepeatLayout = System.Web.UI.WebControls.RepeatLayout.Flow
+            __BuildControl__control28(list.Items)
+            Me.__PageInspector_SetTraceData(list, Nothing, 10295, 702, False)
+            Return list
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control35() As System.Web.UI.LiteralControl
+            ' Literal markup that ends the platform row and labels the instance filter.
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                    <div style=""clear: both; height: 6px;""></div>" & vbCrLf & "                                    <div style=""float: left; padding-top: 4px;""><strong>Instance:</strong></div>" & vbCrLf & "                                    ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 10997, 204, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' First instance item, preselected: records of every instance.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control37() As System.Web.UI.WebControls.ListItem
+            Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
+            item.Value = "All"
+            item.Selected = True
+            item.Text = "All"
+            Return item
+        End Function
+
+        ''' <summary>
+        ''' Values 0 and 1 are the HAInstance flag of the records they select.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control38() As System.Web.UI.WebControls.ListItem
+            Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
+            item.Value = "0"
+            item.Text = "Primary Instance"
+            Return item
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control39() As System.Web.UI.WebControls.ListItem
+            Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
+            item.Value = "1"
+            item.Text = "HA Instance"
+            Return item
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControl__control36(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
+            Dim allItem As System.Web.UI.WebControls.ListItem = __BuildControl__control37()
+            __ctrl.Add(allItem)
+            Dim primaryItem As System.Web.UI.WebControls.ListItem = __BuildControl__control38()
+            __ctrl.Add(primaryItem)
+            Dim haItem As System.Web.UI.WebControls.ListItem = __BuildControl__control39()
+            __ctrl.Add(haItem)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlInstance() As System.Web.UI.WebControls.RadioButtonList
+            Dim list As System.Web.UI.WebControls.RadioButtonList = New System.Web.UI.WebControls.RadioButtonList()
+            Instance = list
+            list.ApplyStyleSheetSkin(Me)
+            list.ID = "Instance"
+            list.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+            list.RepeatLayout = System.Web.UI.WebControls.RepeatLayout.Flow
+            __BuildControl__control36(list.Items)
+            Me.__PageInspector_SetTraceData(list, Nothing, 11201, 412, False)
+            Return list
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control40() As System.Web.UI.LiteralControl
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                    <div style=""clear: both; height: 6px;""></div>" & vbCrLf & "                                    <div style=""float: left; padding-top: 4px;""><strong>Archived Data:</strong></div>" & vbCrLf & "                                    ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 11613, 209, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Value 0 searches the live records and is preselected; value 1 searches the archive.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control42() As System.Web.UI.WebControls.ListItem
+            Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
+            item.Value = "0"
+            item.Selected = True
+            item.Text = "Live Data"
+            Return item
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control43() As System.Web.UI.WebControls.ListItem
+            Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
+            item.Value = "1"
+            item.Text = "Archived Data"
+            Return item
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControl__control41(ByVal __ctrl As System.Web.UI.WebControls.ListItemCollection)
+            Dim liveItem As System.Web.UI.WebControls.ListItem = __BuildControl__control42()
+            __ctrl.Add(liveItem)
+            Dim archivedItem As System.Web.UI.WebControls.ListItem = __BuildControl__control43()
+            __ctrl.Add(archivedItem)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlArchivedData() As System.Web.UI.WebControls.RadioButtonList
+            Dim list As System.Web.UI.WebControls.RadioButtonList = New System.Web.UI.WebControls.RadioButtonList()
+            ArchivedData = list
+            list.ApplyStyleSheetSkin(Me)
+            list.ID = "ArchivedData"
+            list.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+            list.RepeatLayout = System.Web.UI.WebControls.RepeatLayout.Flow
+            __BuildControl__control41(list.Items)
+            Me.__PageInspector_SetTraceData(list, Nothing, 11822, 336, False)
+            Return list
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control44() As System.Web.UI.LiteralControl
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                    <div style=""clear: both; height: 6px;""></div>" & vbCrLf & "                                    <div style=""float: left; padding-top: 4px;""><strong>Maximum Records:</strong>&nbsp;</div>" & vbCrLf & "                                    ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 12158, 217, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Creates the row limit box, stores it in MaximumRecords, and starts it at 1000 rows.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlMaximumRecords() As System.Web.UI.WebControls.TextBox
+            Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+            MaximumRecords = textBox
+            textBox.ApplyStyleSheetSkin(Me)
+            textBox.ID = "MaximumRecords"
+            textBox.Width = New System.Web.UI.WebControls.Unit(60, System.Web.UI.WebControls.UnitType.Pixel)
+            textBox.Text = "1000"
+            Me.__PageInspector_SetTraceData(textBox, Nothing, 12375, 84, False)
+            Return textBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control45() As System.Web.UI.LiteralControl
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 12459, 6, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Creates the small icon beside the row limit and stores it in Img1.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlImg1() As System.Web.UI.WebControls.ImageButton
+            Dim imageButton As System.Web.UI.WebControls.ImageButton = New System.Web.UI.WebControls.ImageButton()
+            Img1 = imageButton
+            imageButton.ApplyStyleSheetSkin(Me)
+            imageButton.ID = "Img1"
+            imageButton.ImageUrl = "~/images/black-info-16.png"
+            imageButton.ImageAlign = System.Web.UI.WebControls.ImageAlign.AbsMiddle
+            imageButton.CausesValidation = False
+            Me.__PageInspector_SetTraceData(imageButton, Nothing, 12465, 134, False)
+            Return imageButton
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control46() As System.Web.UI.LiteralControl
+            ' Literal markup that ends the limit row and opens the table of the list filters, up
+            ' to the password list label. __BuildControl__control170 closes the table.
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                    <div style=""clear: both; height: 10px;""></div>" & vbCrLf & "                                    <table>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td valign=""top"">" & vbCrLf & "                                                <div style=""padding-bottom: 3px; font-weight: bold;"">Password List</div>" & vbCrLf & "                                                ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 12599, 376, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Creates the password list filter and stores it in PasswordListComboBox. Its items come
+        ''' from the database, so none are built here.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlPasswordListComboBox() As Telerik.Web.UI.RadComboBox
+            Dim comboBox As Telerik.Web.UI.RadComboBox = New Telerik.Web.UI.RadComboBox()
+            PasswordListComboBox = comboBox
+            comboBox.ApplyStyleSheetSkin(Me)
+            comboBox.ID = "PasswordListComboBox"
+            comboBox.Skin = "Metro"
+            comboBox.Width = New System.Web.UI.WebControls.Unit(250, System.Web.UI.WebControls.UnitType.Pixel)
+            comboBox.DropDownWidth = New System.Web.UI.WebControls.Unit(340, System.Web.UI.WebControls.UnitType.Pixel)
+            comboBox.AutoPostBack = False
+            comboBox.MaxHeight = New System.Web.UI.WebControls.Unit(300, System.Web.UI.WebControls.UnitType.Pixel)
+            comboBox.CausesValidation = False
+            comboBox.EmptyMessage = "- Select Password List -"
+            comboBox.Filter = Telerik.Web.UI.RadComboBoxFilter.Contains
+            comboBox.AllowCustomText = False
+            comboBox.MarkFirstMatch = False
+            Me.__PageInspector_SetTraceData(comboBox, Nothing, 12975, 455, False)
+            Return comboBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control47() As System.Web.UI.LiteralControl
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                            </td>" & vbCrLf & "                                            <td valign=""top"" style=""width: 10px;""></td>" & vbCrLf & "                                            <td valign=""top"">" & vbCrLf & "                                                <div style=""padding-bottom: 3px; font-weight: bold;"">Activity Type</div>" & vbCrLf & "                                                ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 13430, 376, True)
+            Return literal
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control245() As System.Web.UI.LiteralControl
+            ' Literal markup that closes the outer page container opened by __BuildControl__control25.
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & "    ")
+            Me.__PageInspector_SetTraceData(literal, Nothing, 47936, 22, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Builds the server-side form, stores it in form1, and adds the script manager, the AJAX
+        ''' manager, the outer container and MainPanel in markup order.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
+            Dim form As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
+            form1 = form
+            form.ID = "form1"
+            Dim parser As System.Web.UI.IParserAccessor = form
+            parser.AddParsedSubObject(__BuildControl__control9())
+            parser.AddParsedSubObject(__BuildControlRadScriptManager1())
+            parser.AddParsedSubObject(__BuildControl__control10())
+            parser.AddParsedSubObject(__BuildControlRadAjaxManager1())
+            parser.AddParsedSubObject(__BuildControl__control25())
+            parser.AddParsedSubObject(__BuildControlMainPanel())
+            parser.AddParsedSubObject(__BuildControl__control245())
+            Me.__PageInspector_SetTraceData(form, Nothing, 7665, 40301, False)
+            Return form
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control246() As System.Web.UI.LiteralControl
+            ' Literal markup that closes the body and the document.
+            Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf)
+            Me.__PageInspector_SetTraceData(literal, Nothing, 47966, 20, True)
+            Return literal
+        End Function
+
+        ''' <summary>
+        ''' Builds the whole page in markup order: the document start, the head, the body start,
+        ''' the form and the document end.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As admin_auditing_default_aspx)
+            Dim parser As System.Web.UI.IParserAccessor = __ctrl
+            parser.AddParsedSubObject(__BuildControl__control2())
+            parser.AddParsedSubObject(__BuildControlHead1())
+            parser.AddParsedSubObject(__BuildControl__control8())
+            parser.AddParsedSubObject(__BuildControlform1())
+            parser.AddParsedSubObject(__BuildControl__control246())
+        End Sub
+
+        ''' <summary>
+        ''' Builds the tree and points the render methods' WriteUTF8ResourceString calls at the
+        ''' string resource read in the constructor.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            Me.SetStringResourcePointer(__stringResource, 0)
+            Me.__BuildControlTree(Me)
+            Me.AddWrappedFileDependencies(__fileDependencies)
         End Sub
 
     End Class

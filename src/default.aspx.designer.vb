@@ -235,6 +235,1146 @@ Partial Public Class admin_auditing_default_aspx
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control49() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 1"
+        __ctrl.Value = "Activity Type 1"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control50() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 2"
+        __ctrl.Value = "Activity Type 2"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control51() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 3"
+        __ctrl.Value = "Activity Type 3"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control52() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 4"
+        __ctrl.Value = "Activity Type 4"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control53() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 5"
+        __ctrl.Value = "Activity Type 5"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control54() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 6"
+        __ctrl.Value = "Activity Type 6"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control55() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 7"
+        __ctrl.Value = "Activity Type 7"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control56() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 8"
+        __ctrl.Value = "Activity Type 8"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control57() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 9"
+        __ctrl.Value = "Activity Type 9"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control58() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 10"
+        __ctrl.Value = "Activity Type 10"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control59() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 11"
+        __ctrl.Value = "Activity Type 11"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control60() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 12"
+        __ctrl.Value = "Activity Type 12"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control61() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 13"
+        __ctrl.Value = "Activity Type 13"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control62() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 14"
+        __ctrl.Value = "Activity Type 14"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control63() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 15"
+        __ctrl.Value = "Activity Type 15"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control64() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 16"
+        __ctrl.Value = "Activity Type 16"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control65() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 17"
+        __ctrl.Value = "Activity Type 17"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control66() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 18"
+        __ctrl.Value = "Activity Type 18"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control67() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 19"
+        __ctrl.Value = "Activity Type 19"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control68() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 20"
+        __ctrl.Value = "Activity Type 20"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control69() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 21"
+        __ctrl.Value = "Activity Type 21"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control70() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 22"
+        __ctrl.Value = "Activity Type 22"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control71() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 23"
+        __ctrl.Value = "Activity Type 23"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control72() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 24"
+        __ctrl.Value = "Activity Type 24"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control73() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 25"
+        __ctrl.Value = "Activity Type 25"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control74() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 26"
+        __ctrl.Value = "Activity Type 26"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control75() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 27"
+        __ctrl.Value = "Activity Type 27"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control76() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 28"
+        __ctrl.Value = "Activity Type 28"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control77() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 29"
+        __ctrl.Value = "Activity Type 29"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control78() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 30"
+        __ctrl.Value = "Activity Type 30"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control79() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 31"
+        __ctrl.Value = "Activity Type 31"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control80() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 32"
+        __ctrl.Value = "Activity Type 32"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control81() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 33"
+        __ctrl.Value = "Activity Type 33"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control82() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 34"
+        __ctrl.Value = "Activity Type 34"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control83() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 35"
+        __ctrl.Value = "Activity Type 35"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control84() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 36"
+        __ctrl.Value = "Activity Type 36"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control85() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 37"
+        __ctrl.Value = "Activity Type 37"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control86() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 38"
+        __ctrl.Value = "Activity Type 38"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control87() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 39"
+        __ctrl.Value = "Activity Type 39"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control88() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 40"
+        __ctrl.Value = "Activity Type 40"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control89() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 41"
+        __ctrl.Value = "Activity Type 41"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control90() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 42"
+        __ctrl.Value = "Activity Type 42"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control91() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 43"
+        __ctrl.Value = "Activity Type 43"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control92() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 44"
+        __ctrl.Value = "Activity Type 44"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control93() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 45"
+        __ctrl.Value = "Activity Type 45"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control94() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 46"
+        __ctrl.Value = "Activity Type 46"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control95() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 47"
+        __ctrl.Value = "Activity Type 47"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control96() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 48"
+        __ctrl.Value = "Activity Type 48"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control97() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 49"
+        __ctrl.Value = "Activity Type 49"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control98() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 50"
+        __ctrl.Value = "Activity Type 50"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control99() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 51"
+        __ctrl.Value = "Activity Type 51"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control100() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 52"
+        __ctrl.Value = "Activity Type 52"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control101() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 53"
+        __ctrl.Value = "Activity Type 53"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control102() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 54"
+        __ctrl.Value = "Activity Type 54"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control103() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 55"
+        __ctrl.Value = "Activity Type 55"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control104() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 56"
+        __ctrl.Value = "Activity Type 56"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control105() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 57"
+        __ctrl.Value = "Activity Type 57"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control106() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 58"
+        __ctrl.Value = "Activity Type 58"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control107() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 59"
+        __ctrl.Value = "Activity Type 59"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control108() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 60"
+        __ctrl.Value = "Activity Type 60"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control109() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 61"
+        __ctrl.Value = "Activity Type 61"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control110() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 62"
+        __ctrl.Value = "Activity Type 62"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control111() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 63"
+        __ctrl.Value = "Activity Type 63"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control112() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 64"
+        __ctrl.Value = "Activity Type 64"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control113() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 65"
+        __ctrl.Value = "Activity Type 65"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control114() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 66"
+        __ctrl.Value = "Activity Type 66"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control115() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 67"
+        __ctrl.Value = "Activity Type 67"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control116() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 68"
+        __ctrl.Value = "Activity Type 68"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control117() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 69"
+        __ctrl.Value = "Activity Type 69"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control118() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 70"
+        __ctrl.Value = "Activity Type 70"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control119() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 71"
+        __ctrl.Value = "Activity Type 71"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control120() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 72"
+        __ctrl.Value = "Activity Type 72"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control121() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 73"
+        __ctrl.Value = "Activity Type 73"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control122() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 74"
+        __ctrl.Value = "Activity Type 74"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control123() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 75"
+        __ctrl.Value = "Activity Type 75"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control124() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 76"
+        __ctrl.Value = "Activity Type 76"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control125() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 77"
+        __ctrl.Value = "Activity Type 77"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control126() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 78"
+        __ctrl.Value = "Activity Type 78"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control127() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 79"
+        __ctrl.Value = "Activity Type 79"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control128() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 80"
+        __ctrl.Value = "Activity Type 80"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control129() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 81"
+        __ctrl.Value = "Activity Type 81"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control130() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 82"
+        __ctrl.Value = "Activity Type 82"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control131() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 83"
+        __ctrl.Value = "Activity Type 83"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control132() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 84"
+        __ctrl.Value = "Activity Type 84"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control133() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 85"
+        __ctrl.Value = "Activity Type 85"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control134() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 86"
+        __ctrl.Value = "Activity Type 86"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control135() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 87"
+        __ctrl.Value = "Activity Type 87"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control136() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 88"
+        __ctrl.Value = "Activity Type 88"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control137() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 89"
+        __ctrl.Value = "Activity Type 89"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control138() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 90"
+        __ctrl.Value = "Activity Type 90"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control139() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 91"
+        __ctrl.Value = "Activity Type 91"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control140() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 92"
+        __ctrl.Value = "Activity Type 92"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control141() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 93"
+        __ctrl.Value = "Activity Type 93"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control142() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 94"
+        __ctrl.Value = "Activity Type 94"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control143() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 95"
+        __ctrl.Value = "Activity Type 95"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control144() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 96"
+        __ctrl.Value = "Activity Type 96"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control145() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 97"
+        __ctrl.Value = "Activity Type 97"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control146() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 98"
+        __ctrl.Value = "Activity Type 98"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control147() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 99"
+        __ctrl.Value = "Activity Type 99"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control148() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 100"
+        __ctrl.Value = "Activity Type 100"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control149() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 101"
+        __ctrl.Value = "Activity Type 101"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control150() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 102"
+        __ctrl.Value = "Activity Type 102"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control151() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 103"
+        __ctrl.Value = "Activity Type 103"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control152() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 104"
+        __ctrl.Value = "Activity Type 104"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control153() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 105"
+        __ctrl.Value = "Activity Type 105"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control154() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 106"
+        __ctrl.Value = "Activity Type 106"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control155() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 107"
+        __ctrl.Value = "Activity Type 107"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control156() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 108"
+        __ctrl.Value = "Activity Type 108"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control157() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 109"
+        __ctrl.Value = "Activity Type 109"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control158() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 110"
+        __ctrl.Value = "Activity Type 110"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control159() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 111"
+        __ctrl.Value = "Activity Type 111"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control160() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 112"
+        __ctrl.Value = "Activity Type 112"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control161() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 113"
+        __ctrl.Value = "Activity Type 113"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control162() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.Text = "Activity Type 114"
+        __ctrl.Value = "Activity Type 114"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlActivityTypeComboBox() As Global.Telerik.Web.UI.RadComboBox
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
         __ctrl = New Global.Telerik.Web.UI.RadComboBox
