@@ -29,9 +29,8 @@ Public Class Browser
             result(Attribute(input.Value, "name")) = Attribute(input.Value, "value")
         Next
         For Each sel As Match In Regex.Matches(Html, "<select name=""([^""]+)""[^>]*>(.*?)</select>", RegexOptions.Singleline)
-            Dim options As MatchCollection = Regex.Matches(sel.Groups(2).Value, "<option (?:selected=""selected"" )?value=""([^""]*)""")
-            Dim chosen As Match = Regex.Match(sel.Groups(2).Value, "<option selected=""selected"" value=""([^""]*)""")
-            result(sel.Groups(1).Value) = HttpUtility.HtmlDecode(If(chosen.Success, chosen, options(0)).Groups(1).Value)
+            Dim options As String() = (From o As Match In Regex.Matches(sel.Groups(2).Value, "<option[^>]*>") Select o.Value).ToArray()
+            result(sel.Groups(1).Value) = Attribute(If(options.FirstOrDefault(Function(o) o.Contains("selected=")), options(0)), "value")
         Next
         Return result
     End Function
@@ -50,6 +49,12 @@ Public Class Browser
         form("__EVENTARGUMENT") = argument
         Html = Send(client.PostAsync(Url, New FormUrlEncodedContent(form)))
         Return Html
+    End Function
+
+    ''' <summary>The option values of a select.</summary>
+    Public Function Options(name As String) As String()
+        Dim body As String = Regex.Match(Html, "<select name=""" & name & """[^>]*>(.*?)</select>", RegexOptions.Singleline).Groups(1).Value
+        Return (From o As Match In Regex.Matches(body, " value=""([^""]*)""") Select HttpUtility.HtmlDecode(o.Groups(1).Value)).ToArray()
     End Function
 
     ''' <summary>The grid's data rows, each as the texts of its cells.</summary>

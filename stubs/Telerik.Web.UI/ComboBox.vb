@@ -52,7 +52,6 @@ Namespace Telerik.Web.UI
         Inherits WebControl
         Implements IPostBackDataHandler
 
-        Private _selectedIndex As Integer = -1
         Private _trackedVersion As Integer = -1
 
         Public Event SelectedIndexChanged As EventHandler
@@ -70,15 +69,19 @@ Namespace Telerik.Web.UI
         Public Property NoWrap As Boolean
         Public Property OnClientSelectedIndexChanging As String
 
-        ''' <summary>-1 when nothing is chosen; without an EmptyMessage the first item shows as chosen.</summary>
+        ''' <summary>
+        ''' -1 when nothing is chosen; without an EmptyMessage the first item shows as chosen. Kept in
+        ''' view state, so a postback's change of selection raises SelectedIndexChanged.
+        ''' </summary>
         Public Property SelectedIndex As Integer
             Get
-                If _selectedIndex >= Items.Count Then Return -1
-                If _selectedIndex < 0 AndAlso EmptyMessage = "" AndAlso Items.Count > 0 Then Return 0
-                Return _selectedIndex
+                Dim index As Integer = If(ViewState("SelectedIndex"), -1)
+                If index >= Items.Count Then Return -1
+                If index < 0 AndAlso EmptyMessage = "" AndAlso Items.Count > 0 Then Return 0
+                Return index
             End Get
             Set(value As Integer)
-                _selectedIndex = value
+                ViewState("SelectedIndex") = value
             End Set
         End Property
 
@@ -93,7 +96,7 @@ Namespace Telerik.Web.UI
                 Return If(SelectedItem Is Nothing, "", SelectedItem.Value)
             End Get
             Set(value As String)
-                _selectedIndex = Items.IndexOf(Items.FindItemByValue(value))
+                SelectedIndex = Items.IndexOf(Items.FindItemByValue(value))
             End Set
         End Property
 
@@ -102,19 +105,21 @@ Namespace Telerik.Web.UI
             _trackedVersion = Items.Version
         End Sub
 
+        ''' <summary>The control's own state, and its items when they changed after tracking began.</summary>
         Protected Overrides Function SaveViewState() As Object
-            If Items.Version = _trackedVersion Then Return Nothing
             Dim saved As New List(Of String)
             For Each item As RadComboBoxItem In Items
                 saved.Add(item.Text)
                 saved.Add(item.Value)
             Next
-            Return saved.ToArray()
+            Return New Pair(MyBase.SaveViewState(), If(Items.Version = _trackedVersion, Nothing, saved.ToArray()))
         End Function
 
         Protected Overrides Sub LoadViewState(savedState As Object)
-            If savedState Is Nothing Then Return
-            Dim saved As String() = CType(savedState, String())
+            Dim state As Pair = CType(savedState, Pair)
+            MyBase.LoadViewState(state.First)
+            If state.Second Is Nothing Then Return
+            Dim saved As String() = CType(state.Second, String())
             Items.Clear()
             For i As Integer = 0 To saved.Length - 1 Step 2
                 Items.Add(New RadComboBoxItem(saved(i), saved(i + 1)))
