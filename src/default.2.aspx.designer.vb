@@ -282,7 +282,7 @@ Partial Public Class admin_auditing_default_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __ctrl.ImageUrl = Convert.ToString(Global.Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "HAInstance").ToString = "True", "/images/yes.png", "~/images/spacer.gif"), System.Globalization.CultureInfo.CurrentCulture)
+        __ctrl.ImageUrl = Convert.ToString(Global.Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "HAInstance").ToString = "True", "~/images/yes.png", "~/images/spacer.gif"), System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
 
