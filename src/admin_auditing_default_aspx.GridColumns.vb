@@ -2,6 +2,152 @@ Namespace ASP
 Partial Public Class admin_auditing_default_aspx
     Inherits Global.admin_auditing_default
 
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control173() As Global.Telerik.Web.UI.GridDateTimeColumn
+        Dim __ctrl As Global.Telerik.Web.UI.GridDateTimeColumn
+        __ctrl = New Global.Telerik.Web.UI.GridDateTimeColumn()
+        __ctrl.DataField = "AuditDate"
+        __ctrl.HeaderText = "Date"
+        __ctrl.SortExpression = "AuditDate"
+        __ctrl.UniqueName = "AuditDate"
+        __ctrl.DataType = GetType(Global.System.DateTime)
+        __ctrl.ItemStyle.Width = New Global.System.Web.UI.WebControls.Unit(175, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.HeaderStyle.Width = New Global.System.Web.UI.WebControls.Unit(175, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.FilterControlWidth = New Global.System.Web.UI.WebControls.Unit(140, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.AutoPostBackOnFilter = False
+        __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control176() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+
+        __ctrl = New System.Web.UI.DataBoundLiteralControl(1, 1)
+
+        __ctrl.TemplateControl = Me
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control176
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 39239, 56, False)
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control176(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("Platform").ToString), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control175(ByVal __ctrl As System.Web.UI.Control)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control176())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control177(ByVal __ctrl As Global.System.Web.UI.WebControls.TableItemStyle)
+
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control174() As Global.Telerik.Web.UI.GridTemplateColumn
+        Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+        __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
+        Dim __keytemplate As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control175, Nothing)
+        __ctrl.ItemTemplate = __keytemplate
+        __ctrl.DataField = "Platform"
+        __ctrl.UniqueName = "Platform"
+        __ctrl.SortExpression = "Platform"
+        __ctrl.HeaderText = "Platform"
+        __ctrl.DataType = GetType(Global.System.String)
+
+        __ctrl.AutoPostBackOnFilter = True
+        __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+        Me.__BuildControl__control177(__ctrl.ItemStyle)
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control180() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+
+        __ctrl = New System.Web.UI.DataBoundLiteralControl(1, 1)
+
+        __ctrl.TemplateControl = Me
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control180
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 39723, 54, False)
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control180(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("UserID").ToString), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control179(ByVal __ctrl As System.Web.UI.Control)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control180())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control181(ByVal __ctrl As Global.System.Web.UI.WebControls.TableItemStyle)
+
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control178() As Global.Telerik.Web.UI.GridTemplateColumn
+        Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+        __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
+        Dim __keytemplate As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control179, Nothing)
+        __ctrl.ItemTemplate = __keytemplate
+        __ctrl.DataField = "UserID"
+        __ctrl.UniqueName = "UserID"
+        __ctrl.SortExpression = "UserID"
+        __ctrl.HeaderText = "UserID"
+        __ctrl.DataType = GetType(Global.System.String)
+
+        __ctrl.AutoPostBackOnFilter = True
+        __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+        Me.__BuildControl__control181(__ctrl.ItemStyle)
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control184() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+
+        __ctrl = New System.Web.UI.DataBoundLiteralControl(1, 1)
+
+        __ctrl.TemplateControl = Me
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control184
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 40218, 57, False)
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control184(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("FirstName").ToString), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control183(ByVal __ctrl As System.Web.UI.Control)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control184())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control185(ByVal __ctrl As Global.System.Web.UI.WebControls.TableItemStyle)
+
+    End Sub
+
     '''<summary>
     '''__BuildControl__control182 control.
     '''</summary>
@@ -913,6 +1059,47 @@ Partial Public Class admin_auditing_default_aspx
     Private Sub __BuildControl__control220(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
     End Sub
+
+    ''' <summary>
+    ''' Builds the grid's last column, which shows each record's Description text.
+    ''' DebuggerNonUserCode, used on every builder here, makes the debugger step over these methods
+    ''' while Just My Code is on.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control208() As Telerik.Web.UI.GridTemplateColumn
+        Dim _ctrl As Telerik.Web.UI.GridTemplateColumn = Nothing
+
+
+        ' A new column object is created on each call, and it belongs to the grid once
+        ' __BuildControl__control172 adds it to the column collection.
+        Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
+        ' Row cells come from a compiled template, so the grid calls __BuildControl__control209 to
+        ' create the cell controls for each data row. The second argument is Nothing, so no method
+        ' extracts bound values back out of the template, and this column gives no two-way
+        ' binding.
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control209), Nothing)
+        ' DataField, UniqueName, SortExpression and HeaderText all use Description. Filtering and
+        ' sorting act on that data field, and UniqueName is the key for looking up the column, so
+        ' renaming the field means changing these together.
+        __ctrl.DataField = "Description"
+        __ctrl.UniqueName = "Description"
+        __ctrl.SortExpression = "Description"
+        __ctrl.HeaderText = "Description"
+        ' Typing the column as String gives it the text filter functions.
+        __ctrl.DataType = GetType(System.String)
+        __ctrl.AutoPostBackOnFilter = True
+        ' Contains is preselected and AutoPostBackOnFilter posts the filter back once the filter
+        ' box is committed, without opening the filter menu. For example, typing err matches any
+        ' description containing err, and Err as well because __BuildControl__control221 turns
+        ' case sensitivity off.
+        __ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
+        ' Cell styling for this column is applied in place to its ItemStyle by
+        ' __BuildControl__control220.
+        Me.__BuildControl__control220(__ctrl.ItemStyle)
+        _ctrl = __ctrl
+
+        Return _ctrl
+    End Function
 
 End Class
 End Namespace

@@ -18,47 +18,6 @@ Partial Class admin_auditing_default_aspx
 #Region "Grid View"
 
     ''' <summary>
-    ''' Builds the grid's last column, which shows each record's Description text.
-    ''' DebuggerNonUserCode, used on every builder here, makes the debugger step over these methods
-    ''' while Just My Code is on.
-    ''' </summary>
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control208() As Telerik.Web.UI.GridTemplateColumn
-        Dim _ctrl As Telerik.Web.UI.GridTemplateColumn = Nothing
-
-
-        ' A new column object is created on each call, and it belongs to the grid once
-        ' __BuildControl__control172 adds it to the column collection.
-        Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
-        ' Row cells come from a compiled template, so the grid calls __BuildControl__control209 to
-        ' create the cell controls for each data row. The second argument is Nothing, so no method
-        ' extracts bound values back out of the template, and this column gives no two-way
-        ' binding.
-        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control209), Nothing)
-        ' DataField, UniqueName, SortExpression and HeaderText all use Description. Filtering and
-        ' sorting act on that data field, and UniqueName is the key for looking up the column, so
-        ' renaming the field means changing these together.
-        __ctrl.DataField = "Description"
-        __ctrl.UniqueName = "Description"
-        __ctrl.SortExpression = "Description"
-        __ctrl.HeaderText = "Description"
-        ' Typing the column as String gives it the text filter functions.
-        __ctrl.DataType = GetType(System.String)
-        __ctrl.AutoPostBackOnFilter = True
-        ' Contains is preselected and AutoPostBackOnFilter posts the filter back once the filter
-        ' box is committed, without opening the filter menu. For example, typing err matches any
-        ' description containing err, and Err as well because __BuildControl__control221 turns
-        ' case sensitivity off.
-        __ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
-        ' Cell styling for this column is applied in place to its ItemStyle by
-        ' __BuildControl__control220.
-        Me.__BuildControl__control220(__ctrl.ItemStyle)
-        _ctrl = __ctrl
-
-        Return _ctrl
-    End Function
-
-    ''' <summary>
     ''' Fills the master table's column collection. The order of the Add calls is the left-to-right
     ''' column order: one date-time column first, then nine template columns, ending with
     ''' Description.
