@@ -173,9 +173,6 @@ __ctrl.EnableTheming = True
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadGrid1() As Telerik.Web.UI.RadGrid
-        Dim _ctrl As Telerik.Web.UI.RadGrid = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadGrid()
         ' The page field RadGrid1 is set before any property, so code-behind works with this same
         ' instance.
@@ -212,42 +209,30 @@ Me.__BuildControl__control222( _
 Me.__BuildControl__control225( _
             __ctrl.FilterMenu)
 __PageInspector_SetTraceData(__ctrl, Nothing, 38116, 7797, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control227() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Opens the div with an 8 pixel top margin that holds the export link, purge link and
         ' layout actions under the grid. Its closing tag is in __BuildControl__control243. The
         ' carriage return and line feed characters keep line breaks in the rendered HTML.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <div style=""margin-top: 8px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            " _
+            vbCrLf & "                        <div style=""margin-top: 8px;"">" & vbCrLf & "                            " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 45913, 86, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control228() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Link text for the export button. A LinkButton with no other children takes a single
         ' literal child as its Text.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
             "Export to Excel" _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 46135, 15, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -255,9 +240,6 @@ __PageInspector_SetTraceData(__ctrl, Nothing, 38116, 7797, False)
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlExportButton() As System.Web.UI.WebControls.LinkButton
-        Dim _ctrl As System.Web.UI.WebControls.LinkButton = Nothing
-
-
         Dim __ctrl As New System.Web.UI.WebControls.LinkButton()
         Me.ExportButton = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -270,44 +252,32 @@ __ctrl.CausesValidation = False
 __ctrl.OnClientClick = "return ShowReportLoading();"
             ' The literal is added through IParserAccessor the way parsed markup is, which turns
             ' it into the link's text.
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             Dim __ctrl0 As System.Web.UI.LiteralControl
             __ctrl0 = Me.__BuildControl__control228()
             __parser.AddParsedSubObject(__ctrl0)
             
         __PageInspector_SetTraceData(__ctrl, Nothing, 45999, 168, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control229() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Non-breaking spaces around a bar separate the export and purge links.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "&nbsp;|&nbsp;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            " _
+            "&nbsp;|&nbsp;" & vbCrLf & "                            " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 46167, 43, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control230() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         Dim __ctrl As New System.Web.UI.LiteralControl( _
             "Purge Audit Records" _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 46301, 19, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -316,9 +286,6 @@ __ctrl.OnClientClick = "return ShowReportLoading();"
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPurgeButton() As System.Web.UI.WebControls.LinkButton
-        Dim _ctrl As System.Web.UI.WebControls.LinkButton = Nothing
-
-
         Dim __ctrl As New System.Web.UI.WebControls.LinkButton()
         Me.PurgeButton = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -326,30 +293,23 @@ __ctrl.ID = "PurgeButton"
 __ctrl.CssClass = "stLink"
 ' As with export, no validators run on this postback.
 __ctrl.CausesValidation = False
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             Dim __ctrl0 As System.Web.UI.LiteralControl
             __ctrl0 = Me.__BuildControl__control230()
             __parser.AddParsedSubObject(__ctrl0)
             
         __PageInspector_SetTraceData(__ctrl, Nothing, 46210, 127, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control231() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Line break and indentation between the link row and the actions container.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    " _
+            vbCrLf & "    " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 46337, 6, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
 #End Region
@@ -358,17 +318,12 @@ __ctrl.CausesValidation = False
     
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control232() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Line break and indentation inside the GridActions div, before the drop-down.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        " _
+            vbCrLf & "        " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 46405, 10, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -377,17 +332,12 @@ __ctrl.CausesValidation = False
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control234() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Grid Layout Actions..."
 __ctrl.Font.Italic = True
         __PageInspector_SetTraceData(__ctrl, Nothing, 46619, 76, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -396,18 +346,13 @@ __ctrl.Font.Italic = True
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control235() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Save Grid Layout"
 __ctrl.Value = "Save"
 __ctrl.ImageUrl = "/images/black-save-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 46713, 101, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -415,82 +360,57 @@ __ctrl.ImageUrl = "/images/black-save-16.png"
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control236() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to 10 Records"
 __ctrl.Value = "10"
 __ctrl.ImageUrl = "/images/black-bars-10-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 46832, 105, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control237() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to 20 Records"
 __ctrl.Value = "20"
 __ctrl.ImageUrl = "/images/black-bars-20-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 46955, 105, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control238() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to 30 Records"
 __ctrl.Value = "30"
 __ctrl.ImageUrl = "/images/black-bars-30-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 47078, 105, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control239() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to 40 Records"
 __ctrl.Value = "40"
 __ctrl.ImageUrl = "/images/black-bars-40-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 47201, 105, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control240() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to 50 Records"
 __ctrl.Value = "50"
 __ctrl.ImageUrl = "/images/black-bars-50-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 47324, 105, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -498,18 +418,13 @@ __ctrl.ImageUrl = "/images/black-bars-50-16.png"
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control241() As Telerik.Web.UI.RadComboBoxItem
-        Dim _ctrl As Telerik.Web.UI.RadComboBoxItem = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
 __ctrl.Text = "Reset to All Records"
 __ctrl.Value = "0"
 __ctrl.ImageUrl = "/images/black-bars-all-16.png"
         __PageInspector_SetTraceData(__ctrl, Nothing, 47447, 106, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -557,9 +472,6 @@ __ctrl.ImageUrl = "/images/black-bars-all-16.png"
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGridActionsComboBox() As Telerik.Web.UI.RadComboBox
-        Dim _ctrl As Telerik.Web.UI.RadComboBox = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadComboBox()
         Me.GridActionsComboBox = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -575,23 +487,16 @@ __ctrl.OnClientSelectedIndexChanging = "GridActionsIndexChanging"
         Me.__BuildControl__control233( _
             __ctrl.Items)
 __PageInspector_SetTraceData(__ctrl, Nothing, 46415, 1192, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control242() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    " _
+            vbCrLf & "    " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 47607, 6, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -600,16 +505,13 @@ __PageInspector_SetTraceData(__ctrl, Nothing, 46415, 1192, False)
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGridActions() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim _ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = Nothing
-
-
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GridActions = __ctrl
         __ctrl.ID = "GridActions"
 __ctrl.Attributes("style") = "display: inline;"
             ' The wrapper's children go in as whitespace, the drop-down, then whitespace, matching
             ' their render order.
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             Dim __ctrl0 As System.Web.UI.LiteralControl
             __ctrl0 = Me.__BuildControl__control232()
             __parser.AddParsedSubObject(__ctrl0)
@@ -623,26 +525,19 @@ __ctrl.Attributes("style") = "display: inline;"
             __parser.AddParsedSubObject(__ctrl2)
             
         __PageInspector_SetTraceData(__ctrl, Nothing, 46343, 1276, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control243() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Closes the link-row div opened by __BuildControl__control227, then two enclosing divs
         ' opened earlier in the panel. Opening and closing tags are split across literals, so
         ' adding or removing a div in one place must be matched in the other.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                " _
+            vbCrLf & "                        </div>" & vbCrLf & vbCrLf & "                    </div>" & vbCrLf & "                </div>" & vbCrLf & "                " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 47619, 104, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -650,9 +545,6 @@ __ctrl.Attributes("style") = "display: inline;"
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadAjaxLoadingPanel1() As Telerik.Web.UI.RadAjaxLoadingPanel
-        Dim _ctrl As Telerik.Web.UI.RadAjaxLoadingPanel = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadAjaxLoadingPanel()
         Me.RadAjaxLoadingPanel1 = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -665,26 +557,19 @@ __ctrl.EnableSkinTransparency = True
 ' transparent, so only the indicator shows over the content.
 __ctrl.BackgroundTransparency = 100
         __PageInspector_SetTraceData(__ctrl, Nothing, 47723, 199, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
 #End Region
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control244() As System.Web.UI.LiteralControl
-        Dim _ctrl As System.Web.UI.LiteralControl = Nothing
-
-
         ' Line break and indentation before the panel closes.
         Dim __ctrl As New System.Web.UI.LiteralControl( _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            " _
+            vbCrLf & "            " _
         )
         __PageInspector_SetTraceData(__ctrl, Nothing, 47922, 14, True)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
     ''' <summary>
@@ -693,9 +578,6 @@ __ctrl.BackgroundTransparency = 100
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMainPanel() As Telerik.Web.UI.RadAjaxPanel
-        Dim _ctrl As Telerik.Web.UI.RadAjaxPanel = Nothing
-
-
         Dim __ctrl As New Telerik.Web.UI.RadAjaxPanel()
         Me.MainPanel = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -707,7 +589,7 @@ __ctrl.Height = New System.Web.UI.WebControls.Unit(100, System.Web.UI.WebControl
 __ctrl.CssClass = "mainPanel"
             ' Children are added in render order: the filter controls and search button first,
             ' then the grid, the link row with its actions, and the loading panel last.
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             Dim __ctrl0 As System.Web.UI.LiteralControl
             __ctrl0 = Me.__BuildControl__control26()
             __parser.AddParsedSubObject(__ctrl0)
@@ -851,9 +733,7 @@ __ctrl.CssClass = "mainPanel"
             __parser.AddParsedSubObject(__ctrl34)
             
         __PageInspector_SetTraceData(__ctrl, Nothing, 9216, 38743, False)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
 End Class

@@ -54,8 +54,7 @@ Partial Public Class admin_auditing_default_aspx
     Private Function __BuildControl__control174() As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
-        Dim __keytemplate As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control175, Nothing)
-        __ctrl.ItemTemplate = __keytemplate
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control175, Nothing)
         __ctrl.DataField = "Platform"
         __ctrl.UniqueName = "Platform"
         __ctrl.SortExpression = "Platform"
@@ -103,8 +102,7 @@ Partial Public Class admin_auditing_default_aspx
     Private Function __BuildControl__control178() As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
-        Dim __keytemplate As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control179, Nothing)
-        __ctrl.ItemTemplate = __keytemplate
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control179, Nothing)
         __ctrl.DataField = "UserID"
         __ctrl.UniqueName = "UserID"
         __ctrl.SortExpression = "UserID"
@@ -224,7 +222,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control187(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control188
@@ -318,7 +316,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control191(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control192
@@ -381,7 +379,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl(System.Convert.ToString("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
 
@@ -443,7 +441,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl(System.Convert.ToString("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                        ")
 
         __ctrl.TemplateControl = Me
 
@@ -461,7 +459,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control195(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control196()
@@ -569,7 +567,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control201(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control202
@@ -663,7 +661,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control205(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control206
@@ -730,9 +728,9 @@ Partial Public Class admin_auditing_default_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <div style=""word-break: break-all;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            <div style=""word-break: break-all;"">" & vbCrLf & "                                                ")
 
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            </div>" & vbCrLf & "                                            ")
 
         AddHandler __ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBind__control210)
 
@@ -796,7 +794,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control212
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 
@@ -832,7 +830,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl(System.Convert.ToString("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
 
@@ -878,7 +876,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control215
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 
@@ -912,7 +910,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl(System.Convert.ToString("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
 
@@ -964,7 +962,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control218
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 
@@ -1000,7 +998,7 @@ Partial Public Class admin_auditing_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl(System.Convert.ToString("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                        ")
 
         __ctrl.TemplateControl = Me
 
@@ -1018,7 +1016,7 @@ Partial Public Class admin_auditing_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control209(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control210
@@ -1067,9 +1065,6 @@ Partial Public Class admin_auditing_default_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control208() As Telerik.Web.UI.GridTemplateColumn
-        Dim _ctrl As Telerik.Web.UI.GridTemplateColumn = Nothing
-
-
         ' A new column object is created on each call, and it belongs to the grid once
         ' __BuildControl__control172 adds it to the column collection.
         Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
@@ -1096,9 +1091,7 @@ Partial Public Class admin_auditing_default_aspx
         ' Cell styling for this column is applied in place to its ItemStyle by
         ' __BuildControl__control220.
         Me.__BuildControl__control220(__ctrl.ItemStyle)
-        _ctrl = __ctrl
-
-        Return _ctrl
+        Return __ctrl
     End Function
 
 End Class
